@@ -47,6 +47,11 @@ Public Class MonitorTests
         Assert.True(done())
     End Sub
 
+    Private Shared Sub AssertShown(ByVal monitor As FormMonitor, ParamArray texts() As String)
+        Assert.Equal(texts, {monitor.LabelIgnAngle.Text, monitor.LabelIgnMap.Text, monitor.LabelGpo1.Text, monitor.LabelGpo2.Text,
+                             monitor.LabelRevLimit.Text, monitor.ChargingCoil.Text, monitor.PickupSignal.Text})
+    End Sub
+
     <Fact>
     Public Sub Start_opens_the_link_to_the_unit()
         WriteUnit(3000, 125, 2, 1, 0, 1, 1, 0)
@@ -79,24 +84,12 @@ Public Class MonitorTests
         Assert.False(main.Enabled)
 
         WaitFor(Function() monitor.LabelRpm.Text = "3000")
-        Assert.Equal("12.5", monitor.LabelIgnAngle.Text)
-        Assert.Equal("#2", monitor.LabelIgnMap.Text)
-        Assert.Equal("ON", monitor.LabelGpo1.Text)
-        Assert.Equal("OFF", monitor.LabelGpo2.Text)
-        Assert.Equal("REV LIMIT", monitor.LabelRevLimit.Text)
-        Assert.Equal("ok", monitor.ChargingCoil.Text)
-        Assert.Equal("---", monitor.PickupSignal.Text)
+        AssertShown(monitor, "12.5", "#2", "ON", "OFF", "REV LIMIT", "ok", "---")
 
         ' Under 1000 rpm the angle is not shown; a rev limit byte other than 0 and 1 leaves the text.
         WriteUnit(999, 125, 3, 0, 1, 2, 0, 1)
         WaitFor(Function() monitor.LabelRpm.Text = "999")
-        Assert.Equal("---", monitor.LabelIgnAngle.Text)
-        Assert.Equal("#3", monitor.LabelIgnMap.Text)
-        Assert.Equal("OFF", monitor.LabelGpo1.Text)
-        Assert.Equal("ON", monitor.LabelGpo2.Text)
-        Assert.Equal("REV LIMIT", monitor.LabelRevLimit.Text)
-        Assert.Equal("---", monitor.ChargingCoil.Text)
-        Assert.Equal("ok", monitor.PickupSignal.Text)
+        AssertShown(monitor, "---", "#3", "OFF", "ON", "REV LIMIT", "---", "ok")
 
         WriteUnit(999, 125, 3, 0, 1, 0, 0, 1)
         WaitFor(Function() monitor.LabelRevLimit.Text = "")
