@@ -68,6 +68,7 @@ TEST_ACTIVE:
 
         Call AVR_SetAddress(9)
         adc = Avr_ReadData()
+        If comErr = 1 Then GoTo EXIT_MONITOR
         If adc = 1 Then
             LabelGpo1.Text = "ON"
         Else
@@ -76,6 +77,7 @@ TEST_ACTIVE:
 
         Call AVR_SetAddress(10)
         adc = Avr_ReadData()
+        If comErr = 1 Then GoTo EXIT_MONITOR
         If adc = 1 Then
             LabelGpo2.Text = "ON"
         Else
@@ -97,20 +99,22 @@ TEST_ACTIVE:
         Else
             ChargingCoil.Text = "---"
         End If
+        If comErr = 1 Then GoTo EXIT_MONITOR
 
         Call AVR_SetAddress(24)
         If Avr_ReadData() = 1 Then PickupSignal.Text = "ok" Else PickupSignal.Text = "---"
+        If comErr = 1 Then GoTo EXIT_MONITOR
 
         If ExitButton = 1 Then GoTo EXIT_MONITOR
 
         Timer1.Enabled = True
         Exit Sub
 
-' Each failure retries the whole pass from address 0; the tenth failure gives up, restores the
-' main window and closes.
+' Each failure retries the whole pass from address 0; Exit or the tenth failure restores the main
+' window and closes.
 EXIT_MONITOR:
         commErr = commErr + 1
-        If commErr < 10 Then GoTo TEST_ACTIVE
+        If commErr < 10 And ExitButton = 0 Then GoTo TEST_ACTIVE
         Timer1.Enabled = False
         Form1.Enabled = True
         Form1.Timer1.Enabled = True
