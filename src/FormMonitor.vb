@@ -28,7 +28,7 @@ Public Class FormMonitor
         Dim adc As String
         Dim angVal As Decimal
         Dim digVal As String
-        Dim commErr As Byte = 0
+        Dim commErrCount As Byte = 0
 
         ' Stops both timers so no tick starts again while the link is busy; this one is re-enabled
         ' only after a full pass.
@@ -113,8 +113,8 @@ TEST_ACTIVE:
 ' Each failure retries the whole pass from address 0; Exit or the tenth failure restores the main
 ' window and closes.
 EXIT_MONITOR:
-        commErr = commErr + 1
-        If commErr < 10 And ExitButton = 0 Then GoTo TEST_ACTIVE
+        commErrCount = commErrCount + 1
+        If commErrCount < 10 And ExitButton = 0 Then GoTo TEST_ACTIVE
         Timer1.Enabled = False
         Form1.Enabled = True
         Form1.Timer1.Enabled = True
